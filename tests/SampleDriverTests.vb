@@ -109,8 +109,10 @@ Public Class SampleDriverTests
     End Sub
 
     ' Exit calls End, so the built program runs in a process of its own and xdotool clicks Exit.
+    ' The test's own window, of the same title, is hidden so that the search cannot find it.
     <Fact>
     Public Sub Exit_EndsTheProgram()
+        form.Hide()
         Dim program As Process = Process.Start("mono", """" & GetType(SampleDriver).Assembly.Location & """")
         Try
             Dim window As String = Xdotool("search --sync --onlyvisible --name ""NetConnect SDK VB Sample""").Split(vbLf(0))(0)
