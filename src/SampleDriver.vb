@@ -228,7 +228,8 @@ Friend Class SampleDriver
         Exit Sub
 EditError:
         MsgBox("Error while loading " & cmbFiles.Text & " with following exception [ " & Err.Description & " ]")
-        cmbFiles.SelectedIndex = 0
+        FileClose(2)
+        If cmbFiles.Items.Count > 0 Then cmbFiles.SelectedIndex = 0
     End Sub
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

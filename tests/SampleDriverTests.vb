@@ -63,6 +63,10 @@ Public Class SampleDriverTests
         form.cmbFiles.Text = Path.Combine(home, "missing.ipt")
         Assert.Equal(1, ClickClosingMessageBoxes(form.cmdEdit))
         Assert.Equal(0, form.cmbFiles.SelectedIndex)
+
+        ' No sample files: the list is empty.
+        form.cmbFiles.Items.Clear()
+        Assert.Equal(1, ClickClosingMessageBoxes(form.cmdEdit))
     End Sub
 
     <Fact>
