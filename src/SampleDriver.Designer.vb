@@ -34,7 +34,7 @@ Option Explicit On
 	Public WithEvents cmdTest As System.Windows.Forms.Button
 	Public WithEvents cmbFiles As System.Windows.Forms.ComboBox
 	Public WithEvents Label10 As System.Windows.Forms.Label
-	Public WithEvents ddddd As System.Windows.Forms.Label
+	Public WithEvents lblTransactionMessage As System.Windows.Forms.Label
 	Public WithEvents Label9 As System.Windows.Forms.Label
 	Public WithEvents Label8 As System.Windows.Forms.Label
 	Public WithEvents Label7 As System.Windows.Forms.Label
@@ -67,7 +67,7 @@ Option Explicit On
         Me.cmdTest = New System.Windows.Forms.Button
         Me.cmbFiles = New System.Windows.Forms.ComboBox
         Me.Label10 = New System.Windows.Forms.Label
-        Me.ddddd = New System.Windows.Forms.Label
+        Me.lblTransactionMessage = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
@@ -375,22 +375,22 @@ Option Explicit On
         Me.Label10.AutoSize = False
         Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label10.Name = "Label10"
-        Me.ddddd.Text = "Transaction Message"
-        Me.ddddd.Size = New System.Drawing.Size(121, 17)
-        Me.ddddd.Location = New System.Drawing.Point(8, 32)
-        Me.ddddd.TabIndex = 19
-        Me.ddddd.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ddddd.TextAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.ddddd.BackColor = System.Drawing.SystemColors.Control
-        Me.ddddd.Enabled = True
-        Me.ddddd.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ddddd.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ddddd.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ddddd.UseMnemonic = True
-        Me.ddddd.Visible = True
-        Me.ddddd.AutoSize = False
-        Me.ddddd.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ddddd.Name = "ddddd"
+        Me.lblTransactionMessage.Text = "Transaction Message"
+        Me.lblTransactionMessage.Size = New System.Drawing.Size(121, 17)
+        Me.lblTransactionMessage.Location = New System.Drawing.Point(8, 32)
+        Me.lblTransactionMessage.TabIndex = 19
+        Me.lblTransactionMessage.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTransactionMessage.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblTransactionMessage.BackColor = System.Drawing.SystemColors.Control
+        Me.lblTransactionMessage.Enabled = True
+        Me.lblTransactionMessage.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblTransactionMessage.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblTransactionMessage.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblTransactionMessage.UseMnemonic = True
+        Me.lblTransactionMessage.Visible = True
+        Me.lblTransactionMessage.AutoSize = False
+        Me.lblTransactionMessage.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblTransactionMessage.Name = "lblTransactionMessage"
         Me.Label9.Text = "Output"
         Me.Label9.Size = New System.Drawing.Size(41, 17)
         Me.Label9.Location = New System.Drawing.Point(8, 336)
@@ -549,7 +549,7 @@ Option Explicit On
         Me.Controls.Add(cmdTest)
         Me.Controls.Add(cmbFiles)
         Me.Controls.Add(Label10)
-        Me.Controls.Add(ddddd)
+        Me.Controls.Add(lblTransactionMessage)
         Me.Controls.Add(Label9)
         Me.Controls.Add(Label8)
         Me.Controls.Add(Label7)
