@@ -19,7 +19,7 @@ Option Explicit On
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     Public ToolTip1 As System.Windows.Forms.ToolTip
-    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents cmdExit As System.Windows.Forms.Button
 	Public WithEvents cmbMethod As System.Windows.Forms.ComboBox
 	Public WithEvents chkFirstInBatch As System.Windows.Forms.CheckBox
     Public WithEvents txtInput As System.Windows.Forms.TextBox
@@ -52,7 +52,7 @@ Option Explicit On
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(SampleDriver))
         Me.components = New System.ComponentModel.Container
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
-        Me.Command1 = New System.Windows.Forms.Button
+        Me.cmdExit = New System.Windows.Forms.Button
         Me.cmbMethod = New System.Windows.Forms.ComboBox
         Me.chkFirstInBatch = New System.Windows.Forms.CheckBox
         Me.txtInput = New System.Windows.Forms.TextBox
@@ -98,20 +98,20 @@ Option Explicit On
         Me.HelpButton = False
         Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         Me.Name = "SampleDriver"
-        Me.Command1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Command1.Text = "Exit"
-        Me.Command1.Size = New System.Drawing.Size(73, 25)
-        Me.Command1.Location = New System.Drawing.Point(608, 8)
-        Me.Command1.TabIndex = 24
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command1.BackColor = System.Drawing.SystemColors.Control
-        Me.Command1.CausesValidation = True
-        Me.Command1.Enabled = True
-        Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command1.TabStop = True
-        Me.Command1.Name = "Command1"
+        Me.cmdExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.cmdExit.Text = "Exit"
+        Me.cmdExit.Size = New System.Drawing.Size(73, 25)
+        Me.cmdExit.Location = New System.Drawing.Point(608, 8)
+        Me.cmdExit.TabIndex = 24
+        Me.cmdExit.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdExit.BackColor = System.Drawing.SystemColors.Control
+        Me.cmdExit.CausesValidation = True
+        Me.cmdExit.Enabled = True
+        Me.cmdExit.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmdExit.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmdExit.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmdExit.TabStop = True
+        Me.cmdExit.Name = "cmdExit"
         Me.cmbMethod.Size = New System.Drawing.Size(145, 21)
         Me.cmbMethod.Location = New System.Drawing.Point(536, 176)
         Me.cmbMethod.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -534,7 +534,7 @@ Option Explicit On
         Me.Label1.AutoSize = False
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Label1.Name = "Label1"
-        Me.Controls.Add(Command1)
+        Me.Controls.Add(cmdExit)
         Me.Controls.Add(cmbMethod)
         Me.Controls.Add(chkFirstInBatch)
         Me.Controls.Add(txtInput)

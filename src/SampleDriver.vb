@@ -300,10 +300,10 @@ TestError:
     End Sub
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    ' Sub:      Command1_Click
+    ' Sub:      cmdExit_Click
     ' Purpose:  Exit the sample applicaion
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+    Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
         ' Closes every file opened through FileOpen before the process ends.
         FileClose()
         Me.Close()
