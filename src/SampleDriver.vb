@@ -56,9 +56,7 @@ Friend Class SampleDriver
     ' Purpose:    Return the file directory containing IPT files
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Function TestfileDir() As String
-        Dim sDir As String
-        sDir = Environ(PAYMENTECH_HOME)
-        TestfileDir = sDir
+        TestfileDir = Environ(PAYMENTECH_HOME)
     End Function
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
