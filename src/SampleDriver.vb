@@ -146,7 +146,7 @@ Friend Class SampleDriver
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' Function: ByteToString
-    ' Purpose:  Convert a byte to a string based on the ByteConvertor structure
+    ' Purpose:  Convert a byte to a string based on the ByteConverter structure
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Function ByteToString(ByVal bByte As Byte) As String
         Dim x As Int32
@@ -299,7 +299,7 @@ TestError:
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' Sub:      cmdExit_Click
-    ' Purpose:  Exit the sample applicaion
+    ' Purpose:  Exit the sample application
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
         ' Closes every file opened through FileOpen before the process ends.
@@ -311,7 +311,7 @@ TestError:
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' Sub:      SampleDriver_Load
     ' Purpose:  Initialize some controls on the form and create a structure used
-    '           to conve byte to string
+    '           to convert byte to string
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub SampleDriver_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         LoadFiles(TestfileDir())
